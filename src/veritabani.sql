@@ -1,0 +1,22 @@
+-- Schema of veritabani.MDB, an SQLite file reached through the SQLite3 ODBC driver.
+CREATE TABLE dagitim_1 (sinav_adi TEXT, numarasi TEXT, adi_soyadi TEXT, sinifi TEXT, cinsiyeti TEXT, salon_kodu TEXT, sira_no INTEGER, rastgele INTEGER);
+CREATE TABLE dagitim_2 (salon_id TEXT, salon_adi TEXT, blok_adeti INTEGER, oturma INTEGER, blok_1 INTEGER, blok_2 INTEGER, blok_3 INTEGER, blok_4 INTEGER, blok_5 INTEGER, blok_6 INTEGER, blok_7 INTEGER, blok_8 INTEGER, blok_9 INTEGER, blok_10 INTEGER, sira_no INTEGER, bb_1 INTEGER, bb_2 INTEGER, bb_3 INTEGER, bb_4 INTEGER, bb_5 INTEGER, bb_6 INTEGER, bb_7 INTEGER, bb_8 INTEGER, bb_9 INTEGER, bb_10 INTEGER, bs_1 INTEGER, bs_2 INTEGER, bs_3 INTEGER, bs_4 INTEGER, bs_5 INTEGER, bs_6 INTEGER, bs_7 INTEGER, bs_8 INTEGER, bs_9 INTEGER, bs_10 INTEGER);
+CREATE TABLE gozetmenler (oturum_kodu TEXT, salon_kodu TEXT, adi_soyadi TEXT);
+CREATE TABLE kayit_ogrenciler (oturum_kodu TEXT, sinav_adi TEXT, numarasi TEXT, adi_soyadi TEXT, sinifi TEXT, cinsiyeti TEXT, salon_kodu TEXT, sira_no INTEGER);
+CREATE TABLE kayit_oturumlar (oturum_kodu TEXT, oturum_adi TEXT, yerlesen INTEGER, yerlesemeyen INTEGER, tarihi DATETIME, saati TEXT, sinav_no TEXT, donem TEXT, yili TEXT);
+CREATE TABLE kayit_salonlar (oturum_kodu TEXT, salon_id TEXT, salon_adi TEXT, bina_adi TEXT, kat TEXT, kapasite INTEGER, blok_adeti INTEGER, oturma INTEGER, ogretmen_masasi TEXT, blok_1 INTEGER, blok_2 INTEGER, blok_3 INTEGER, blok_4 INTEGER, blok_5 INTEGER, blok_6 INTEGER, blok_7 INTEGER, blok_8 INTEGER, blok_9 INTEGER, blok_10 INTEGER, en_buyuk_blok INTEGER);
+CREATE TABLE kayit_sinavlar (oturum_kodu TEXT, sinav_adi TEXT, kisi_sayisi INTEGER, renk_no INTEGER);
+CREATE TABLE kullanici_bilgileri (okul_adi TEXT, mudur TEXT, e_okul_kullanici TEXT, e_okul_sifre TEXT);
+CREATE TABLE kurulum_bilgi (kod INTEGER, bilgi TEXT);
+CREATE TABLE ogrenciler (ogrenci_no TEXT, adi_soyadi TEXT, sinif_kodu TEXT, sinif_adi TEXT, sube_adi TEXT, tum_adi TEXT, cinsiyeti TEXT);
+CREATE TABLE ogretmenler (ogretmen_kodu TEXT, adi_soyadi TEXT, bransi TEXT);
+CREATE TABLE sinav_kayit (sinav_kodu TEXT, sinav_adi TEXT, sinav_tarihi DATETIME, sinav_no TEXT, sinav_saati TEXT, donemi TEXT, yili TEXT);
+CREATE TABLE sinav_kayit_dagitim_1 (sinav_kodu TEXT, sinav_adi TEXT, numarasi TEXT, adi_soyadi TEXT, sinifi TEXT, cinsiyeti TEXT, salon_kodu TEXT, sira_no INTEGER, rastgele INTEGER);
+CREATE TABLE sinav_kayit_dgv1 (sinav_kodu TEXT, sinav_adi TEXT, mevcut INTEGER);
+CREATE TABLE sinav_kayit_dgv2 (sinav_kodu TEXT, sinif_adi TEXT, mevcut INTEGER);
+CREATE TABLE sinav_kayit_dgv3 (sinav_kodu TEXT, sinif_adi TEXT, mevcut INTEGER, girecegi TEXT);
+CREATE TABLE sinav_kayit_secili_salonlar (sinav_kodu TEXT, salon_adi TEXT);
+CREATE TABLE sinav_salon_kapatma (salon_id TEXT, sira_no INTEGER, pbox_no INTEGER, tur INTEGER);
+CREATE TABLE sinav_salonlari (salon_id TEXT, salon_adi TEXT, bina_adi TEXT, kat TEXT, kapasite INTEGER, blok_adeti INTEGER, oturma INTEGER, ogretmen_masasi TEXT, blok_1 INTEGER, blok_2 INTEGER, blok_3 INTEGER, blok_4 INTEGER, blok_5 INTEGER, blok_6 INTEGER, blok_7 INTEGER, blok_8 INTEGER, blok_9 INTEGER, blok_10 INTEGER, bb_1 INTEGER, bb_2 INTEGER, bb_3 INTEGER, bb_4 INTEGER, bb_5 INTEGER, bb_6 INTEGER, bb_7 INTEGER, bb_8 INTEGER, bb_9 INTEGER, bb_10 INTEGER, bs_1 INTEGER, bs_2 INTEGER, bs_3 INTEGER, bs_4 INTEGER, bs_5 INTEGER, bs_6 INTEGER, bs_7 INTEGER, bs_8 INTEGER, bs_9 INTEGER, bs_10 INTEGER, en_buyuk_blok INTEGER);
+CREATE TABLE siniflar (sinif_kodu TEXT, sinif_adi TEXT, sube_adi TEXT, tum_adi TEXT);
+INSERT INTO kurulum_bilgi (kod, bilgi) VALUES (1, '0');
