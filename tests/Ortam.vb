@@ -115,3 +115,36 @@ Public NotInheritable Class Mesajlar
         saat.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' Works on a form when the program shows it, such as a dialog that a click opens with
+''' ShowDialog: a Forms timer, ticking inside the dialog's modal loop, finds the visible form by
+''' name and runs the given work on it once.
+''' </summary>
+Public NotInheritable Class Acilinca
+    Implements IDisposable
+
+    Public Yapildi As Boolean
+    Private ReadOnly formAdi As String
+    Private ReadOnly yapilacak As Action(Of Form)
+    Private WithEvents saat As New Timer With {.Interval = 30}
+
+    Public Sub New(ByVal formAdi As String, ByVal yapilacak As Action(Of Form))
+        Me.formAdi = formAdi
+        Me.yapilacak = yapilacak
+        saat.Start()
+    End Sub
+
+    Private Sub saat_Tick(sender As Object, e As EventArgs) Handles saat.Tick
+        Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(a) a.Name = formAdi AndAlso a.Visible)
+        If f Is Nothing Then Return
+        saat.Stop()
+        Yapildi = True
+        yapilacak(f)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        saat.Stop()
+        saat.Dispose()
+    End Sub
+End Class
