@@ -1,6 +1,6 @@
 Imports OrtakSinav.My
 
-''' <summary>The teacher screen Form13 (update and delete) and the clear-all screen Form30.</summary>
+''' <summary>The teacher screens Form10 and Form13 (update and delete), and the clear-all screen Form30.</summary>
 <Collection("Formlar")>
 Public Class OgretmenTests
 
@@ -13,6 +13,16 @@ Public Class OgretmenTests
         f.Button1.PerformClick()
         Return f
     End Function
+
+    <Fact>
+    Public Sub Form10_OpensTheTeacherUpdateScreen()
+        Using o As New Ortam, acilan As New Acilinca("Form13", Sub(f) f.Close())
+            Dim f = MyProject.Forms.Form10
+            f.Show()
+            f.Button5.PerformClick()
+            Assert.True(acilan.Yapildi)
+        End Using
+    End Sub
 
     <Fact>
     Public Sub Form13_UpdatesTheSelectedTeacherUnderItsCode()
