@@ -422,5 +422,44 @@ Partial Public Class Form29
 
     End Sub
 
+    ''' <summary>
+    ''' Chooses the old version's database file and puts its path into the text box.
+    ''' </summary>
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+
+        If OpenFD2.ShowDialog() = Windows.Forms.DialogResult.OK Then VeriyoluTextBox.Text = OpenFD2.FileName
+
+    End Sub
+
+    ''' <summary>
+    ''' Copies the chosen file to Tampon\EskiVT.MDB, which the EskiVT TableAdapters read, fills the
+    ''' seven tables from it and lists the fetched students and teachers.
+    ''' </summary>
+    Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) Handles Button9.Click
+
+        Dim i As Integer
+
+        My.Computer.FileSystem.CopyFile(VeriyoluTextBox.Text, My.Computer.FileSystem.CurrentDirectory + "\Tampon\EskiVT.MDB", True)
+
+        Kullanici_bilgileriTableAdapter.Fill(EskiVTDataSet.kullanici_bilgileri)
+        OgrencilerTableAdapter.Fill(EskiVTDataSet.ogrenciler)
+        OgretmenlerTableAdapter.Fill(EskiVTDataSet.ogretmenler)
+        SiniflarTableAdapter.Fill(EskiVTDataSet.siniflar)
+        Dagitim_2TableAdapter.Fill(EskiVTDataSet.dagitim_2)
+        Sinav_salonlariTableAdapter.Fill(EskiVTDataSet.sinav_salonlari)
+        Sinav_salon_kapatmaTableAdapter.Fill(EskiVTDataSet.sinav_salon_kapatma)
+
+        DataGridView1.Rows.Clear()
+        For i = 0 To OgrencilerDataGridView.Rows.Count - 1
+            DataGridView1.Rows.Add(OgrencilerDataGridView.Rows(i).Cells(0).Value, OgrencilerDataGridView.Rows(i).Cells(1).Value, OgrencilerDataGridView.Rows(i).Cells(5).Value, OgrencilerDataGridView.Rows(i).Cells(6).Value)
+        Next i
+
+        DataGridView2.Rows.Clear()
+        For i = 0 To OgretmenlerDataGridView.Rows.Count - 1
+            DataGridView2.Rows.Add(OgretmenlerDataGridView.Rows(i).Cells(1).Value, OgretmenlerDataGridView.Rows(i).Cells(2).Value)
+        Next i
+
+    End Sub
+
 
 End Class
