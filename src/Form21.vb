@@ -249,7 +249,9 @@ Public Class Form21
 
         End If
         ExcelBekle.Visible = False
-        ' Closes the form after whichever branch ran. A new load needs a new instance.
+        ' Closes the form after whichever branch ran: Close ends the dialog, so Mono enables its caller
+        ' again, and Dispose makes the next load a new instance.
+        Close()
         Dispose()
     End Sub
 
