@@ -194,7 +194,7 @@ Public Class Form27
         Yedek_Klasor = Kaynak_Yolu & "blttampon2\" & HardDiskNo & "~" & Isim & ".zip"
 
         Try
-            My.Computer.FileSystem.CopyFile(Kaynak_Yolu & "veritabani.mdb", Database, True)
+            My.Computer.FileSystem.CopyFile(Kaynak_Yolu & "veritabani.MDB", Database, True)
         Catch ex As Exception
             MsgBox("          Veritabani Yolunuz Bulunamadi veya Veritabaniniz Kullanimda. Programi Farkli Bir Klasorde Calistiriyorsaniz, Klasor Isimlerini Degistirdiyseniz veya Veritabaniniz Uzerinde Su An Herhangi Bir Islem Yapiyorsaniz Bu Uyariyi Alabilirsiniz. Lutfen Islemlerinizi Sonlandiriniz veya Programi Kendi Klasorunde Calistiriniz. YEDEGINIZ BULUTA ALINAMIYOR.", vbOKOnly, "UYARI")
             Exit Sub
@@ -202,7 +202,8 @@ Public Class Form27
 
         ZipFile.CreateFromDirectory(Kaynak_Yolu & "blttampon\", Yedek_Klasor)
 
-        My.Computer.Network.UploadFile(Yedek_Klasor, Hedef_Yolu, "", "", True, 1000)
+        ' showUI False: Mono's Visual Basic runtime fails in its own progress dialog.
+        My.Computer.Network.UploadFile(Yedek_Klasor, Hedef_Yolu, "", "", False, 1000)
         Tamponlari_Temizle()
         MsgBox("Yedeginiz Buluta Basariyla Yuklenmistir.!")
         Me.Dispose()

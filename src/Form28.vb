@@ -230,7 +230,8 @@ Public Class Form28
                 End If
 
                 Tamponlari_Temizle()
-                My.Computer.Network.DownloadFile(Yedekler_Adres & Yol_Yedek, Kaynak_Yolu & "blttampon\dvc.zip", "", "", True, 1000, True)
+                ' showUI False: Mono's Visual Basic runtime fails in its own progress dialog.
+                My.Computer.Network.DownloadFile(Yedekler_Adres & Yol_Yedek, Kaynak_Yolu & "blttampon\dvc.zip", "", "", False, 1000, True)
                 ZipFile.ExtractToDirectory(Kaynak_Yolu & "blttampon\dvc.zip", Kaynak_Yolu & "blttampon2")
 
                 Dim dizi22 As String
@@ -239,7 +240,7 @@ Public Class Form28
      Kaynak_Yolu & "blttampon2")
                     dizi22 = dosya33
                 Next
-                My.Computer.FileSystem.CopyFile(dizi22, (Kaynak_Yolu & "veritabani.mdb"), True)
+                My.Computer.FileSystem.CopyFile(dizi22, (Kaynak_Yolu & "veritabani.MDB"), True)
                 Tamponlari_Temizle()
                 MsgBox("          " & Isim_Yedek & " Adli Yedeginiz Buluttan Basariyla Yuklendi.!")
                 Me.Dispose()

@@ -159,8 +159,12 @@ Namespace Mono.WebKit
         Public Sub Home() Implements INavigation.Home, INavigation.Reload, INavigation.Stop
             Throw New NotSupportedException()
         End Sub
+        ' Mono's WebBrowser asks for this (ReloadOption.None: only if expired) whenever a dialog disables
+        ' or enables its window, and drops its document until the page has loaded. No page expires here:
+        ' the same page is loaded again at once.
         Public Sub Reload(opt As ReloadOption) Implements INavigation.Reload
-            Throw New NotSupportedException()
+            If opt <> ReloadOption.None Then Throw New NotSupportedException()
+            If Page IsNot Nothing Then Handler("LoadFinished")?.DynamicInvoke(GetTransparentProxy(), New LoadFinishedEventArgs(Page.Url))
         End Sub
         Public Sub Go(offset As Integer) Implements INavigation.Go
             Throw New NotSupportedException()
