@@ -247,6 +247,7 @@ Public Class Form19
         MsgBox("          Oturumunuz Sisteme Basariyla Kaydedildi.", , "Kayit Basarili")
 
         ' Closes the form once the save has finished.
+        Me.Close()
         Me.Dispose()
 
     End Sub

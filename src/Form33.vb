@@ -55,11 +55,7 @@ Public Class Form33
         Dim dbe As DAO.DBEngine
         Dim rs As DAO.Recordset
 
-        ' The DAO engine is created late-bound from its COM class id, so the project needs no
-        ' compile-time DAO engine reference.
-        Dim daoGuid As Guid = New System.Guid("00000100-0000-0010-8000-00AA006D2EA4")
-        Dim myDaoType As Type = System.Type.GetTypeFromCLSID(daoGuid)
-        dbe = System.Activator.CreateInstance(myDaoType)
+        dbe = New DAO.DBEngine
 
         db = dbe.OpenDatabase(mybaglantividao)
         Form16.DateTimePicker1.Text = Sinav_tarihiDateTimePicker.Text
@@ -182,6 +178,7 @@ Public Class Form33
         Form16.DataGridView2.Sort(Form16.DataGridView2.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
 
         ExcelBekle.Visible = False
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class
