@@ -25,6 +25,7 @@ Public Class Form16
         Next
         Label28.Text = VeritabaniDataSet.dagitim_1.Rows.Count
         Label29.Text = yerlesen
+        Return 1
     End Function
 
     ''' <summary>Unticks every hall and clears the colours of the ticked rows.</summary>
@@ -36,6 +37,7 @@ Public Class Form16
             DataGridView4.Rows(i).Cells(2).Style.BackColor = Color.Empty
             DataGridView4.Rows(i).Cells(3).Style.BackColor = Color.Empty
         Next
+        Return 1
     End Function
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -67,7 +67,8 @@ Module Server
             values("mesaj") = ""
         ElseIf values.ContainsKey("panelden_kayit") Then
             Dim account As String() = AccountFields.Select(Function(name) Value(values, name).Replace(vbTab, " ")).ToArray()
-            If account.Any(Function(field) field.Trim() = "") Then
+            ' The MAC address is the machine's, not a field of the form: a loopback-only machine sends none.
+            If AccountFields.Where(Function(name) name <> "macadres").Any(Function(name) Value(values, name).Trim() = "") Then
                 values("kay_cev") = "HATA"
             Else
                 File.AppendAllText(accounts, String.Join(vbTab, account) & vbLf)
