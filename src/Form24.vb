@@ -1,9 +1,16 @@
-''' <summary>Salon yoklama listesi: the halls of a saved session, to tick.</summary>
+''' <summary>Salon yoklama listesi: the same screen as Form23, the halls of a saved session, to tick.</summary>
 Public Class Form24
-    Public oturum_kodu As String
+    Inherits Form23
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Form21.Nereden = "salon_yoklama"
-        Form21.ShowDialog()
+    Public Sub New()
+        MyBase.New()
+        Me.Name = "Form24"
+        Me.Text = "Salon Yoklama Listesi"
     End Sub
+
+    Protected Overrides ReadOnly Property Nereden() As String
+        Get
+            Return "salon_yoklama"
+        End Get
+    End Property
 End Class

@@ -321,7 +321,6 @@ Namespace veritabaniDataSetTableAdapters
 
         Public Enum UpdateOrderOption
             InsertUpdateDelete = 0
-            UpdateInsertDelete = 1
         End Enum
 
         Public Property UpdateOrder() As UpdateOrderOption
