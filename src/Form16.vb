@@ -6,10 +6,14 @@ Public Class Form16
         DataGridView4.Rows.Clear()
         ' The halls come unticked, in the column order Form19 and Form33 read.
         For Each salon In VeritabaniDataSet.sinav_salonlari.Rows
-            DataGridView4.Rows.Add(False, salon("salon_id"), salon("salon_adi"), salon("kapasite"), salon("blok_adeti"), salon("oturma"),
+            Dim satir = DataGridView4.Rows.Add(False, salon("salon_id"), salon("salon_adi"), salon("kapasite"), salon("blok_adeti"), salon("oturma"),
                                    salon("blok_1"), salon("blok_2"), salon("blok_3"), salon("blok_4"), salon("blok_5"),
                                    salon("blok_6"), salon("blok_7"), salon("blok_8"), salon("blok_9"), salon("blok_10"),
                                    salon("bina_adi"), salon("kat"), salon("ogretmen_masasi"), salon("en_buyuk_blok"))
+            ' A NULL column becomes an empty cell, which Form19's Val reads as 0.
+            For Each hucre As DataGridViewCell In DataGridView4.Rows(satir).Cells
+                If IsDBNull(hucre.Value) Then hucre.Value = ""
+            Next
         Next
         dagitim_1_doldur()
     End Sub

@@ -20,3 +20,4 @@ CREATE TABLE sinav_salon_kapatma (salon_id TEXT, sira_no INTEGER, pbox_no INTEGE
 CREATE TABLE sinav_salonlari (salon_id TEXT, salon_adi TEXT, bina_adi TEXT, kat TEXT, kapasite INTEGER, blok_adeti INTEGER, oturma INTEGER, ogretmen_masasi TEXT, blok_1 INTEGER, blok_2 INTEGER, blok_3 INTEGER, blok_4 INTEGER, blok_5 INTEGER, blok_6 INTEGER, blok_7 INTEGER, blok_8 INTEGER, blok_9 INTEGER, blok_10 INTEGER, bb_1 INTEGER, bb_2 INTEGER, bb_3 INTEGER, bb_4 INTEGER, bb_5 INTEGER, bb_6 INTEGER, bb_7 INTEGER, bb_8 INTEGER, bb_9 INTEGER, bb_10 INTEGER, bs_1 INTEGER, bs_2 INTEGER, bs_3 INTEGER, bs_4 INTEGER, bs_5 INTEGER, bs_6 INTEGER, bs_7 INTEGER, bs_8 INTEGER, bs_9 INTEGER, bs_10 INTEGER, en_buyuk_blok INTEGER);
 CREATE TABLE siniflar (sinif_kodu TEXT, sinif_adi TEXT, sube_adi TEXT, tum_adi TEXT);
 INSERT INTO kurulum_bilgi (kod, bilgi) VALUES (1, '0');
+INSERT INTO kullanici_bilgileri (okul_adi, mudur, e_okul_kullanici, e_okul_sifre) VALUES ('', '', '', '');

@@ -77,6 +77,8 @@ Public Class DagitimTests
     Public Sub Form19_SavesTheLoadedExamAsASession()
         Using o As New Ortam, m As New Mesajlar()
             KayitliSinavYaz(o)
+            ' As an import from the old version leaves them: the blocks A2 does not have are NULL, and saved as 0.
+            o.Yaz("UPDATE sinav_salonlari SET blok_3 = NULL, blok_4 = NULL, blok_5 = NULL, blok_6 = NULL, blok_7 = NULL, blok_8 = NULL, blok_9 = NULL, blok_10 = NULL WHERE salon_adi = 'A2'")
             Dim f16 = SinaviGetir()
             Using a As New Acilinca("Form19", Sub(f)
                                                   Dim f19 = CType(f, OrtakSinav.Form19)

@@ -8,6 +8,8 @@ Public Class EskiVersiyonTests
     Public Sub Form29_FetchesTheOldDatabaseAndMovesItIntoTheNewOne()
         Using o As New Ortam, m As New Mesajlar("Yes")
             Ortam.VeritabaniYap("veriler.MDB")
+            ' The old version's database holds only its own school row, not the one the schema puts in.
+            Ortam.Calistir("veriler.MDB", "DELETE FROM kullanici_bilgileri")
             Dim satirlar = {
                 "kullanici_bilgileri|'Ataturk Lisesi', 'Ali Veli', 'okul', 'sifre'",
                 "ogrenciler|'101', 'Ayşe Yılmaz', '9A', '9', 'A', '9. Sinif A Subesi', 'Kız'",

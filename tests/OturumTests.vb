@@ -80,19 +80,19 @@ Public Class OturumTests
     <Fact>
     Public Sub Form25_ListsTheTickedClassesThroughExcel()
         Using o As New Ortam, m As New Mesajlar()
+            ' The database is as the schema makes it: its one kullanici_bilgileri row holds empty values.
             OturumYaz(o, "OT1")
-            o.Yaz("INSERT INTO kullanici_bilgileri VALUES ('ATATURK LISESI', 'Ahmet Bey', '', '')")
             Dim f = MyProject.Forms.Form25
             f.Show()
             OturumYukle(f.Button1)
             f.Button4.PerformClick()
             f.Button2.PerformClick()
             Dim satir = IO.File.ReadAllLines(IO.Directory.GetFiles(o.Klasor, "Excel_*.csv").Single()).Select(Function(s) s.Replace("""", "")).ToList()
-            Assert.Equal("ATATURK LISESI,,,,,,,", satir(0))
+            Assert.Equal(",,,,,,,", satir(0))
             Assert.StartsWith("2023-2024 EGITIM OGRETIM YILI 2. DONEM 1. YAZILI (", satir(1))
             Assert.Equal({"9A SINIFININ SINAV YERİ ÇİZELGESİ,,,,,,,", "SN,NO,ADI SOYADI,SINAV,BİNA,KAT,SALON,SIRA",
                           "1,12,Ali Kaya,Matematik,A Blok,1,101,1", "2,15,Veli Can,Fizik,---,---,---,0"}, satir.Skip(2).Take(4))
-            Assert.Equal({",,,,,,Okul Müdürü,", ",,,,,,Ahmet Bey,"}, satir.Skip(8).Take(2))
+            Assert.Equal({",,,,,,Okul Müdürü,", ",,,,,,,"}, satir.Skip(8).Take(2))
             Assert.Equal("10B SINIFININ SINAV YERİ ÇİZELGESİ,,,,,,,", satir(12))
             Assert.Equal("1,20,Can Er,Matematik,A Blok,1,101,Ö.M", satir(14))
         End Using
