@@ -47,10 +47,9 @@ Public Class Form13
         If MsgBox("          Sectiginiz Ogretmenin Bilgileri Duzenlediginiz Sekliyle Guncellenecektir. Devam Edip Guncelleme Islemini Gerceklestirmek Istediginizden Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = MsgBoxResult.No Then
             Exit Sub
         End If
-        ' Updating is a delete followed by an insert under the same ogrno, so the teacher keeps
-        ' its code. Ogretmen_Sil runs first so only one row holds that code.
-        OgretmenlerTableAdapter.Ogretmen_Sil(ogrno)
-        OgretmenlerTableAdapter.Insert(ogrno, Trim(TextBox1.Text), TextBox3.Text)
+        ' The row is updated in place under ogrno, so the teacher keeps its code, and a write that
+        ' fails leaves the stored row as it was.
+        OgretmenlerTableAdapter.Ogretmen_Guncelle(Trim(TextBox1.Text), TextBox3.Text, ogrno)
         Me.OgretmenlerTableAdapter.Fill(Me.VeritabaniDataSet.ogretmenler)
         OgretmenlerDataGridView.Sort(OgretmenlerDataGridView.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
         Call temizle()

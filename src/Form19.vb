@@ -33,6 +33,8 @@ Public Class Form19
         ' The loops below run on the UI thread, so the label is painted now or it would not appear
         ' until the save ends.
         ExcelBekle.Refresh()
+        ' The loops pump messages: the button stays off so that a second click saves nothing twice.
+        Button5.Enabled = False
         Dim id_no(6) As String
         id_no(0) = Now.Year
         id_no(1) = Now.Month
@@ -143,6 +145,9 @@ Public Class Form19
                     'HATA OLURSA ONUNLA ILGILEN
 
                     Kayit_salonlarTableAdapter.Sil(oturum_id_no)
+                    vt1.Close()
+                    ExcelBekle.Visible = False
+                    Button5.Enabled = True
 
                     MsgBox("          Kayit Islemi Duzgun Tamamlanamadi.! Lutfen Tekrar Deneyiniz.", , "KAYIT HATASI")
                     Exit Sub

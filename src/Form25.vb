@@ -202,19 +202,19 @@ Public Class Form25
                         End If
                         i = i + 1
                     Next
+                    KitapcikIndex.Range(KitapcikIndex.Cells(k, 1), KitapcikIndex.Cells(i - 1, 8)).Borders.Color = 0L
+                    KitapcikIndex.Range(KitapcikIndex.Cells(k + 1, 1), KitapcikIndex.Cells(i - 1, 8)).horizontalAlignment = 1
+                    i += 2
+                    KitapcikIndex.Cells(i, 7).Value = "Okul Müdürü"
+                    i += 1
+                    KitapcikIndex.Cells(i, 7).Value = mudur
+                    i += 1
+                    ' Inserts a manual page break above the row after the signature, so the next class
+                    ' starts on a new printed page. Example: a first class of 20 students fills rows
+                    ' 1-3 with titles, row 4 with the header and rows 5-24 with students. The
+                    ' signature goes in rows 27-28, and the next class starts at row 29.
+                    sheets.Rows(i).PageBreak = -4135
                 End If
-                KitapcikIndex.Range(KitapcikIndex.Cells(k, 1), KitapcikIndex.Cells(i - 1, 8)).Borders.Color = 0L
-                KitapcikIndex.Range(KitapcikIndex.Cells(k + 1, 1), KitapcikIndex.Cells(i - 1, 8)).horizontalAlignment = 1
-                i += 2
-                KitapcikIndex.Cells(i, 7).Value = "Okul Müdürü"
-                i += 1
-                KitapcikIndex.Cells(i, 7).Value = mudur
-                i += 1
-                ' Inserts a manual page break above the row after the signature, so the next class
-                ' starts on a new printed page. Example: a first class of 20 students fills rows
-                ' 1-3 with titles, row 4 with the header and rows 5-24 with students. The
-                ' signature goes in rows 27-28, and the next class starts at row 29.
-                sheets.Rows(i).PageBreak = -4135
             End If
         Next
         If CheckBox1.Checked = True Then

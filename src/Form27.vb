@@ -152,8 +152,11 @@ Public Class Form27
         WebBrowser1.Document.GetElementById("hdno").SetAttribute("value", HardDiskNo)
         Sonuc = WebBrowser1.Document.GetElementById("sonuc").GetAttribute("value")
         WebBrowser1.Document.All.Item("liste_getir_buton").InvokeMember("click")
+        ' A server that has not filled the result within 30 seconds counts as an error.
+        Dim Son_Zaman As Date = Now.AddSeconds(30)
         While Len(Sonuc) < 2
             Sonuc = WebBrowser1.Document.GetElementById("sonuc").GetAttribute("value")
+            If Len(Sonuc) < 2 And Now > Son_Zaman Then Sonuc = "HATA"
             Application.DoEvents()
         End While
         If Sonuc = "HATA" Then
@@ -176,7 +179,8 @@ Public Class Form27
 
         If My.Computer.Network.IsAvailable = False Then
             MsgBox("          Bilgisayarinizda Internet Baglantisi Yok. Bu Sebeple Buluta Yedekleme Islemini Gerceklestiremezsiniz.", vbOKOnly, "Internet Baglantisi Yok")
-            End
+            Me.Dispose()
+            Exit Sub
         End If
 
         Dim Yedek_Klasor As String
@@ -203,7 +207,13 @@ Public Class Form27
         ZipFile.CreateFromDirectory(Kaynak_Yolu & "blttampon\", Yedek_Klasor)
 
         ' showUI False: Mono's Visual Basic runtime fails in its own progress dialog.
-        My.Computer.Network.UploadFile(Yedek_Klasor, Hedef_Yolu, "", "", False, 1000)
+        Try
+            My.Computer.Network.UploadFile(Yedek_Klasor, Hedef_Yolu, "", "", False, 1000)
+        Catch ex As Exception
+            Tamponlari_Temizle()
+            MsgBox("          Yedeginiz Buluta Yuklenirken Bir Hata Olustu. Bulut Sunucusundan Kaynakli Gecici Bir Sorun Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz.", vbOKOnly, "HATA OLUSTU")
+            Exit Sub
+        End Try
         Tamponlari_Temizle()
         MsgBox("Yedeginiz Buluta Basariyla Yuklenmistir.!")
         Me.Dispose()

@@ -134,7 +134,8 @@ Public Class Form28
 
         If My.Computer.Network.IsAvailable = False Then
             MsgBox("          Bilgisayarinizda Internet Baglantisi Yok. Bu Sebeple Buluta Yedekleme/Geri Yukleme Islemlerini Gerceklestiremezsiniz.", MsgBoxStyle.OkOnly, "Internet Baglantisi Yok")
-            End
+            Me.Dispose()
+            Return 1
         End If
 
         DataGridView1.Columns(1).Visible = False
@@ -157,8 +158,11 @@ Public Class Form28
         '-------------------------------------------------------------------------------------------------
 
         WebBrowser1.Document.All("liste_getir_buton").InvokeMember("click")
+        ' A server that has not filled the result within 30 seconds counts as an error.
+        Dim son_zaman As Date = Now.AddSeconds(30)
         Do While Len(sonuc) < 2
             sonuc = WebBrowser1.Document.GetElementById("sonuc").GetAttribute("value")
+            If Len(sonuc) < 2 And Now > son_zaman Then sonuc = "HATA"
             Application.DoEvents()
         Loop
 
@@ -231,7 +235,13 @@ Public Class Form28
 
                 Tamponlari_Temizle()
                 ' showUI False: Mono's Visual Basic runtime fails in its own progress dialog.
-                My.Computer.Network.DownloadFile(Yedekler_Adres & Yol_Yedek, Kaynak_Yolu & "blttampon\dvc.zip", "", "", False, 1000, True)
+                Try
+                    My.Computer.Network.DownloadFile(Yedekler_Adres & Yol_Yedek, Kaynak_Yolu & "blttampon\dvc.zip", "", "", False, 1000, True)
+                Catch ex As Exception
+                    Tamponlari_Temizle()
+                    MsgBox("          Yedeginiz Buluttan Yuklenirken Bir Hata Olustu. Bulut Sunucusundan Kaynakli Gecici Bir Sorun Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, "HATA OLUSTU")
+                    Exit Sub
+                End Try
                 ZipFile.ExtractToDirectory(Kaynak_Yolu & "blttampon\dvc.zip", Kaynak_Yolu & "blttampon2")
 
                 Dim dizi22 As String
@@ -269,8 +279,11 @@ Public Class Form28
         WebBrowser1.Document.GetElementById("sonuc_silme").SetAttribute("value", "")
         Dim dosya_islem_sonuc As String = ""
         WebBrowser1.Document.All("sil_buton").InvokeMember("click")
+        ' A server that has not answered the delete within 30 seconds counts as an error.
+        Dim son_zaman As Date = Now.AddSeconds(30)
         Do While Len(dosya_islem_sonuc) < 2
             dosya_islem_sonuc = WebBrowser1.Document.GetElementById("sonuc_silme").GetAttribute("value")
+            If Len(dosya_islem_sonuc) < 2 And Now > son_zaman Then dosya_islem_sonuc = "ZAMAN ASIMI"
             Application.DoEvents()
         Loop
 

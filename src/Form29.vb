@@ -35,8 +35,11 @@ Partial Public Class Form29
         ' the waiting label would not appear until the work had finished.
         ExcelBekle.Refresh()
 
-        ' Clearing finishes before the database is opened or any row is written. From here on the
-        ' earlier contents are gone, even if a later step throws.
+        ' The database is copied to Tampon before the clearing. Any error from here until the
+        ' database is closed goes to Geri_Yukle, which puts the copy back, so the earlier contents
+        ' are not lost.
+        My.Computer.FileSystem.CopyFile(My.Computer.FileSystem.CurrentDirectory + "\veritabani.MDB", My.Computer.FileSystem.CurrentDirectory + "\Tampon\veritabani.MDB", True)
+        On Error GoTo Geri_Yukle
         OgrencilerTableAdapter1.Tumunu_Sil()
         OgretmenlerTableAdapter1.Tumunu_Sil()
         SiniflarTableAdapter1.Tumunu_Sil()
@@ -80,8 +83,8 @@ Partial Public Class Form29
 
             kayit_takip.AddNew()
 
-            ' Trim converts the cell to a String. Nothing becomes an empty string, while
-            ' DBNull.Value raises InvalidCastException and stops the transfer partway.
+            ' Trim converts the cell to a String. Nothing becomes an empty string; Button9 has
+            ' already turned the old database's empty (NULL) text into empty strings.
             dao_alanlari(0).Value = Trim(Kullanici_bilgileriDataGridView.Rows(0).Cells(0).Value)
             dao_alanlari(1).Value = Trim(Kullanici_bilgileriDataGridView.Rows(0).Cells(1).Value)
             dao_alanlari(2).Value = Trim(Kullanici_bilgileriDataGridView.Rows(0).Cells(2).Value)
@@ -405,9 +408,10 @@ Partial Public Class Form29
             Next i
         End If
 
-        ' Closing the database ends the DAO session opened above. Any exception before this line
-        ' leaves it open, and the waiting label stays visible.
+        ' Closing the database ends the DAO session opened above. An error before this line goes
+        ' to Geri_Yukle, which closes it and hides the waiting label.
         veritabani.Close()
+        On Error GoTo 0
 
 
         ExcelBekle.Visible = False
@@ -418,7 +422,13 @@ Partial Public Class Form29
         ' Disposing the form closes it. No code after this line may touch its controls or
         ' adapters.
         Me.Dispose()
+        Exit Sub
 
+Geri_Yukle:
+        If veritabani IsNot Nothing Then veritabani.Close()
+        My.Computer.FileSystem.CopyFile(My.Computer.FileSystem.CurrentDirectory + "\Tampon\veritabani.MDB", My.Computer.FileSystem.CurrentDirectory + "\veritabani.MDB", True)
+        ExcelBekle.Visible = False
+        MsgBox("          Eski Veritabaninizdaki Veriler Aktarilirken Bir Hata Olustu. Veritabaniniz Aktarmadan Onceki Haline Geri Getirildi.", MsgBoxStyle.OkOnly, "HATA OLUSTU")
 
     End Sub
 
@@ -448,6 +458,16 @@ Partial Public Class Form29
         Dagitim_2TableAdapter.Fill(EskiVTDataSet.dagitim_2)
         Sinav_salonlariTableAdapter.Fill(EskiVTDataSet.sinav_salonlari)
         Sinav_salon_kapatmaTableAdapter.Fill(EskiVTDataSet.sinav_salon_kapatma)
+
+        ' Text left empty (NULL) in the old database becomes an empty string, so that Button1's
+        ' Trim takes it as it takes any other text.
+        For Each tablo As DataTable In EskiVTDataSet.Tables
+            For Each satir As DataRow In tablo.Rows
+                For Each sutun As DataColumn In tablo.Columns
+                    If sutun.DataType Is GetType(String) AndAlso satir.IsNull(sutun) Then satir(sutun) = ""
+                Next
+            Next
+        Next
 
         DataGridView1.Rows.Clear()
         For i = 0 To OgrencilerDataGridView.Rows.Count - 1

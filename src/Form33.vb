@@ -106,8 +106,8 @@ Public Class Form33
 
                 rs.Update()
             Next
-            db.Close()
         End If
+        db.Close()
 
         Form16.dagitim_1_doldur()
 

@@ -78,10 +78,9 @@ Public Class Form8
         tumAdi = CStr(SiniflarDataGridView.Rows(0).Cells(2).Value)
         sinifAdi = CStr(SiniflarDataGridView.Rows(0).Cells(3).Value)
 
-        ' The update replaces the record: delete by student number, then insert a new row with the
-        ' same number.
-        OgrencilerTableAdapter.Ogrenci_Sil(Trim(Ogrenci_noTextBox.Text))
-        OgrencilerTableAdapter.Insert(siranumarasi, adi_soyadi, sinifID, sinifKodu, tumAdi, sinifAdi, cinsiyeti)
+        ' The record is updated in place under its student number, so a write that fails leaves the
+        ' stored row as it was.
+        OgrencilerTableAdapter.Ogrenci_Guncelle(adi_soyadi, sinifID, sinifKodu, tumAdi, sinifAdi, cinsiyeti, Trim(siranumarasi))
         Me.OgrencilerTableAdapter.Fill(Me.VeritabaniDataSet.ogrenciler)
         MsgBox("          Ogrenci Bilgileriniz Basariyla Guncellendi.", 0, "Guncelleme Basarili")
     End Sub

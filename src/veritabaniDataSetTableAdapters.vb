@@ -160,6 +160,11 @@ Namespace veritabaniDataSetTableAdapters
             Return CInt(Deger("SELECT COUNT(*) FROM ogrenciler WHERE ogrenci_no = ?", ogrenci_no))
         End Function
 
+        Public Function Ogrenci_Guncelle(ByVal adi_soyadi As String, ByVal sinif_kodu As String, ByVal sinif_adi As String, ByVal sube_adi As String, ByVal tum_adi As String, ByVal cinsiyeti As String, ByVal ogrenci_no As String) As Integer
+            Return Calistir("UPDATE ogrenciler SET adi_soyadi = ?, sinif_kodu = ?, sinif_adi = ?, sube_adi = ?, tum_adi = ?, cinsiyeti = ? WHERE ogrenci_no = ?", _
+                            adi_soyadi, sinif_kodu, sinif_adi, sube_adi, tum_adi, cinsiyeti, ogrenci_no)
+        End Function
+
         Public Function Ogrenci_Sil(ByVal ogrenci_no As String) As Integer
             Return Calistir("DELETE FROM ogrenciler WHERE ogrenci_no = ?", ogrenci_no)
         End Function
@@ -177,8 +182,8 @@ Namespace veritabaniDataSetTableAdapters
             Return Doldur(dataTable, "SELECT * FROM ogretmenler")
         End Function
 
-        Public Function Insert(ByVal ogretmen_kodu As String, ByVal adi_soyadi As String, ByVal bransi As String) As Integer
-            Return Calistir("INSERT INTO ogretmenler (ogretmen_kodu, adi_soyadi, bransi) VALUES (?, ?, ?)", ogretmen_kodu, adi_soyadi, bransi)
+        Public Function Ogretmen_Guncelle(ByVal adi_soyadi As String, ByVal bransi As String, ByVal ogretmen_kodu As String) As Integer
+            Return Calistir("UPDATE ogretmenler SET adi_soyadi = ?, bransi = ? WHERE ogretmen_kodu = ?", adi_soyadi, bransi, ogretmen_kodu)
         End Function
 
         Public Function Ogretmen_Sil(ByVal ogretmen_kodu As String) As Integer

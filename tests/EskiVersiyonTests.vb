@@ -13,7 +13,7 @@ Public Class EskiVersiyonTests
             Dim satirlar = {
                 "kullanici_bilgileri|'Ataturk Lisesi', 'Ali Veli', 'okul', 'sifre'",
                 "ogrenciler|'101', 'Ayşe Yılmaz', '9A', '9', 'A', '9. Sinif A Subesi', 'Kız'",
-                "ogrenciler|'102', 'Mehmet Kaya', '9B', '9', 'B', '9. Sinif B Subesi', 'Erkek'",
+                "ogrenciler|'102', 'Mehmet Kaya', '9B', '9', NULL, '9. Sinif B Subesi', 'Erkek'",
                 "ogretmenler|'1', 'Fatma Demir', 'Matematik'",
                 "siniflar|'9A', '9', 'A', '9. Sinif A Subesi'",
                 "dagitim_2|'S1', 'Salon 1', " & String.Join(", ", Enumerable.Range(1, 33)),
@@ -36,7 +36,7 @@ Public Class EskiVersiyonTests
             f.Button1.PerformClick()
             Assert.Contains("Basariyla Alindi", m.Son)
             For Each tablo In {"kullanici_bilgileri", "ogrenciler", "ogretmenler", "siniflar", "dagitim_2", "sinav_salonlari", "sinav_salon_kapatma"}
-                Assert.Equal(satirlar.Where(Function(t) t.StartsWith(tablo & "|")).Select(Function(t) t.Substring(tablo.Length + 1).Replace("'", "").Replace(", ", "|")), o.Oku("SELECT * FROM " & tablo))
+                Assert.Equal(satirlar.Where(Function(t) t.StartsWith(tablo & "|")).Select(Function(t) t.Substring(tablo.Length + 1).Replace("'", "").Replace("NULL", "").Replace(", ", "|")), o.Oku("SELECT * FROM " & tablo))
             Next
         End Using
     End Sub

@@ -99,6 +99,25 @@ Public Class OturumTests
     End Sub
 
     <Fact>
+    Public Sub Form25_PrintsNothingForClassesWhoseSessionWasDeletedMeanwhile()
+        Using o As New Ortam, m As New Mesajlar("Yes")
+            OturumYaz(o, "OT1")
+            Dim f = MyProject.Forms.Form25
+            f.Show()
+            OturumYukle(f.Button1)
+            Using a As New Acilinca("Form21", Sub(g)
+                                                  DirectCast(g, OrtakSinav.Form21).Button11.PerformClick()
+                                                  g.Close()
+                                              End Sub)
+                f.Button1.PerformClick()
+            End Using
+            f.Button4.PerformClick()
+            f.Button2.PerformClick()
+            Assert.DoesNotContain(IO.File.ReadAllLines(IO.Directory.GetFiles(o.Klasor, "Excel_*.csv").Single()), Function(s) s.Contains("Okul Müdürü"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Form25_RefusesWhenNoClassIsTicked()
         Using o As New Ortam, m As New Mesajlar()
             MyProject.Forms.Form25.Show()

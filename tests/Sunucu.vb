@@ -40,3 +40,55 @@ Public NotInheritable Class Sunucu
         If IO.Directory.Exists(Klasor) Then IO.Directory.Delete(Klasor, True)
     End Sub
 End Class
+
+''' <summary>
+''' A backup server that answers every page but leaves the result of a click empty, as a server
+''' that errors out does: a loopback HttpListener in the test process, made the program's proxy.
+''' With Dosya set, the list click answers that one backup, so only the delete stays unanswered.
+''' </summary>
+Public NotInheritable Class CevapsizSunucu
+    Implements IDisposable
+
+    Public Dosya As String = ""
+    Private ReadOnly dinleyici As New Net.HttpListener
+
+    Public Sub New()
+        Dim bos As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        bos.Start()
+        Dim port = CType(bos.LocalEndpoint, Net.IPEndPoint).Port
+        bos.Stop()
+        dinleyici.Prefixes.Add("http://*:" & port & "/")
+        dinleyici.Start()
+        Dim dinle As New Threading.Thread(AddressOf Cevapla) With {.IsBackground = True}
+        dinle.Start()
+        Environment.SetEnvironmentVariable("MONO_BROWSER_ENGINE", "webkit")
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port)
+    End Sub
+
+    Private Sub Cevapla()
+        Try
+            Do
+                Dim istek = dinleyici.GetContext()
+                Dim liste = New IO.StreamReader(istek.Request.InputStream).ReadToEnd().Contains("liste_getir_buton") AndAlso Dosya <> ""
+                Dim degerler As New Dictionary(Of String, String) From {{"sonuc", If(liste, "BASARILI", "")}, {"dosyalar", If(liste, Dosya, "")}, {"dosyalar_full", If(liste, "hd/" & Dosya, "")}}
+                Dim sayfa As New Text.StringBuilder("<html><body><form method=""post"" action=""" & istek.Request.Url.AbsolutePath & """>")
+                For Each ad In {"hdno", "sonuc", "dosyalar", "dosyalar_full", "tarih_saat", "silinecek_yol", "sonuc_silme"}
+                    sayfa.Append("<input type=""text"" id=""" & ad & """ name=""" & ad & """ value=""" & If(degerler.ContainsKey(ad), degerler(ad), "") & """>")
+                Next
+                For Each ad In {"liste_getir_buton", "sil_buton"}
+                    sayfa.Append("<input type=""submit"" id=""" & ad & """ name=""" & ad & """ value=""" & ad & """>")
+                Next
+                Dim veri = Text.Encoding.UTF8.GetBytes(sayfa.Append("</form></body></html>").ToString())
+                istek.Response.ContentType = "text/html; charset=utf-8"
+                istek.Response.OutputStream.Write(veri, 0, veri.Length)
+                istek.Response.Close()
+            Loop
+        Catch ex As Net.HttpListenerException
+        Catch ex As ObjectDisposedException
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        dinleyici.Close()
+    End Sub
+End Class
