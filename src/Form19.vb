@@ -37,15 +37,14 @@ Public Class Form19
         Button5.Enabled = False
         Dim id_no(6) As String
         id_no(0) = Now.Year
-        id_no(1) = Now.Month
-        id_no(2) = Now.Day
-        id_no(3) = Now.Hour
-        id_no(4) = Now.Minute
-        id_no(5) = Now.Second
-        id_no(6) = Now.Millisecond
-        ' The parts are joined without zero padding. For example, month 3, day 7, hour 9, minute
-        ' 5, second 4 and millisecond 120 add "3795 4120" (as "37954120") after the year. The code
-        ' is only as unique as this text.
+        id_no(1) = Format(Now.Month, "00")
+        id_no(2) = Format(Now.Day, "00")
+        id_no(3) = Format(Now.Hour, "00")
+        id_no(4) = Format(Now.Minute, "00")
+        id_no(5) = Format(Now.Second, "00")
+        id_no(6) = Format(Now.Millisecond, "000")
+        ' Each part is zero padded to a fixed width, so two different times never join into
+        ' the same code.
         oturum_id_no = id_no(0) & id_no(1) & id_no(2) & id_no(3) & id_no(4) & id_no(5) & id_no(6)
 
         Dim ad As String

@@ -170,6 +170,7 @@ Public Class Form28
             ExcelBekle.Visible = False
             MsgBox("          Daha Once Alinmis Bulut Yedekleriniz Incelenirken Bir Hata Olustu. Bulut Sunucusundan Kaynakli Gecici Bir Sorun Olabilir. Lutfen Daha Sonra Tekrar Deneyiniz.", MsgBoxStyle.OkOnly, "HATA OLUSTU")
             Me.Dispose()
+            Return 1
         End If
 
         If sonuc = "DOSYAYOK" Then
