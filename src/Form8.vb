@@ -26,7 +26,7 @@ Public Class Form8
         If OgrencilerDataGridView.Rows.Count = 0 Then
             Exit Sub
         Else
-            TextBox1.Text = Trim(CStr(OgrencilerDataGridView.CurrentRow.Cells(0).Value))
+            TextBox1.Text = Trim(OgrencilerDataGridView.CurrentRow.Cells(0).Value)
             ' With ClearBeforeFill, this refills siniflar with only the current student's class,
             ' so Rows(0) below is that class; ComboBox1 items stay as loaded.
             SiniflarTableAdapter.Koda_Gore_Bul(Me.VeritabaniDataSet.siniflar, Trim(Sinif_koduTextBox.Text))
@@ -39,10 +39,9 @@ Public Class Form8
                     End If
                 Next
             End If
-            Dim ca As String = CinsiyetiTextBox.Text
             ' Any value other than "Kız" selects index 1, "Erkek", matching ComboBox2's item
             ' order.
-            Select Case ca
+            Select Case CinsiyetiTextBox.Text
                 Case "Kız"
                     ComboBox2.SelectedIndex = 0
                 Case Else
@@ -54,17 +53,16 @@ Public Class Form8
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         If Len(Trim(Ogrenci_noTextBox.Text)) = 0 Then Exit Sub
         If Len(Trim(TextBox1.Text)) = 0 Then
-            MsgBox("          Ogrenci Adi Bilgisi Bos Birakilamaz", 0, "Eksik Bilgi")
+            MsgBox("          Ogrenci Adi Bilgisi Bos Birakilamaz", MsgBoxStyle.OkOnly, "Eksik Bilgi")
             Exit Sub
         End If
         If ComboBox1.Items.Count = 0 Then
-            MsgBox("          Sisteminizde Ogrencinizin Kaydolabilecegi Hicbir Sinif Bulunamadi", 0, "Eksik Bilgi")
+            MsgBox("          Sisteminizde Ogrencinizin Kaydolabilecegi Hicbir Sinif Bulunamadi", MsgBoxStyle.OkOnly, "Eksik Bilgi")
             Exit Sub
         End If
-        ' Style 4 shows Yes and No buttons.
-        If MsgBox("          " & Ogrenci_noTextBox.Text & " Numarali Ogrenci " & Adi_soyadiTextBox.Text & " Adli Ogrenciye Ait Bilgiler Guncellenecektir. Devam Edip Guncelleme Islemini Onayliyor Musunuz?", 4, "Guncelleme Onayi") = vbNo Then Exit Sub
+        If MsgBox("          " & Ogrenci_noTextBox.Text & " Numarali Ogrenci " & Adi_soyadiTextBox.Text & " Adli Ogrenciye Ait Bilgiler Guncellenecektir. Devam Edip Guncelleme Islemini Onayliyor Musunuz?", MsgBoxStyle.YesNo, "Guncelleme Onayi") = vbNo Then Exit Sub
 
-        Dim siranumarasi, adi_soyadi, cinsiyeti, sinifID, sinifKodu, sinifAdi, tumAdi As String
+        Dim siranumarasi, adi_soyadi, cinsiyeti, sinif_kodu, sinif_adi, sube_adi, tum_adi As String
 
         siranumarasi = Ogrenci_noTextBox.Text
         adi_soyadi = Trim(TextBox1.Text)
@@ -73,15 +71,15 @@ Public Class Form8
         ' siniflar is refilled with the class whose full name is selected, and Rows(0) is then
         ' read by column position.
         SiniflarTableAdapter.Tum_Adina_Gore_Bul(Me.VeritabaniDataSet.siniflar, Trim(ComboBox1.Text))
-        sinifID = CStr(SiniflarDataGridView.Rows(0).Cells(0).Value)
-        sinifKodu = CStr(SiniflarDataGridView.Rows(0).Cells(1).Value)
-        tumAdi = CStr(SiniflarDataGridView.Rows(0).Cells(2).Value)
-        sinifAdi = CStr(SiniflarDataGridView.Rows(0).Cells(3).Value)
+        sinif_kodu = SiniflarDataGridView.Rows(0).Cells(0).Value
+        sinif_adi = SiniflarDataGridView.Rows(0).Cells(1).Value
+        sube_adi = SiniflarDataGridView.Rows(0).Cells(2).Value
+        tum_adi = SiniflarDataGridView.Rows(0).Cells(3).Value
 
         ' The record is updated in place under its student number, so a write that fails leaves the
         ' stored row as it was.
-        OgrencilerTableAdapter.Ogrenci_Guncelle(adi_soyadi, sinifID, sinifKodu, tumAdi, sinifAdi, cinsiyeti, Trim(siranumarasi))
+        OgrencilerTableAdapter.Ogrenci_Guncelle(adi_soyadi, sinif_kodu, sinif_adi, sube_adi, tum_adi, cinsiyeti, Trim(siranumarasi))
         Me.OgrencilerTableAdapter.Fill(Me.VeritabaniDataSet.ogrenciler)
-        MsgBox("          Ogrenci Bilgileriniz Basariyla Guncellendi.", 0, "Guncelleme Basarili")
+        MsgBox("          Ogrenci Bilgileriniz Basariyla Guncellendi.", MsgBoxStyle.OkOnly, "Guncelleme Basarili")
     End Sub
 End Class
