@@ -60,11 +60,11 @@ Public Class Form21
         Dim deger, deger2 As String
         Dim renk As Color
         Dim sayi, sayi2 As Integer
-        Dim tavari As Boolean = False
+        Dim gozetmen_mi As Boolean = False
         ' AllowUserToAddRows is False, so zero rows means no saved session and CurrentRow would be
         ' Nothing.
         If Kayit_oturumlarDataGridView.Rows.Count = 0 Then
-            MsgBox("          Sisteme Kayitli Hicbir Oturum Yok.", 0 + 0, "Kayitli Oturum Yok")
+            MsgBox("          Sisteme Kayitli Hicbir Oturum Yok.", MsgBoxStyle.OkOnly, "Kayitli Oturum Yok")
             Exit Sub
         End If
         ExcelBekle.Visible = True
@@ -82,14 +82,14 @@ Public Class Form21
                 For i = 0 To OgretmenlerDataGridView.Rows.Count - 1
                     deger = Trim(OgretmenlerDataGridView.Rows(i).Cells(0).Value)
                     If GozetmenlerDataGridView.Rows.Count > 0 Then
-                        tavari = False
+                        gozetmen_mi = False
                         For j = 0 To GozetmenlerDataGridView.Rows.Count - 1
                             If Trim(GozetmenlerDataGridView.Rows(j).Cells(2).Value) = deger Then
-                                tavari = True
+                                gozetmen_mi = True
                                 Exit For
                             End If
                         Next
-                        If tavari = False Then Form20.DataGridView2.Rows.Add(deger)
+                        If gozetmen_mi = False Then Form20.DataGridView2.Rows.Add(deger)
                     Else
                         Form20.DataGridView2.Rows.Add(deger)
                     End If
@@ -257,12 +257,12 @@ Public Class Form21
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If Kayit_oturumlarDataGridView.Rows.Count = 0 Then
-            MsgBox("          Sisteme Kayitli Hicbir Oturum Yok.", 0 + 0, "Kayitli Oturum Yok")
+            MsgBox("          Sisteme Kayitli Hicbir Oturum Yok.", MsgBoxStyle.OkOnly, "Kayitli Oturum Yok")
             Exit Sub
         End If
 
-        ' Style 4 shows Yes/No buttons. Only No cancels.
-        If MsgBox("          " & Kayit_oturumlarDataGridView.CurrentRow.Cells(1).Value & " Adli Oturuma Ait Bilgiler Sistemden Kalici Olarak Silinecektir. Devam Edip Silme Islemini Tamamlamak Istiyor Musunuz?", 4, "Silme Onayi") = MsgBoxResult.No Then
+        ' Only No cancels.
+        If MsgBox("          " & Kayit_oturumlarDataGridView.CurrentRow.Cells(1).Value & " Adli Oturuma Ait Bilgiler Sistemden Kalici Olarak Silinecektir. Devam Edip Silme Islemini Tamamlamak Istiyor Musunuz?", MsgBoxStyle.YesNo, "Silme Onayi") = MsgBoxResult.No Then
             Exit Sub
         End If
 
@@ -285,6 +285,6 @@ Public Class Form21
         Me.Kayit_oturumlarTableAdapter.Fill(Me.VeritabaniDataSet.kayit_oturumlar)
         ExcelBekle.Visible = False
 
-        MsgBox("          Oturumunuza Ait Bilgiler Sistemden Basariyla Silinmistir.", 0 + 0, "Silme Basarili")
+        MsgBox("          Oturumunuza Ait Bilgiler Sistemden Basariyla Silinmistir.", MsgBoxStyle.OkOnly, "Silme Basarili")
     End Sub
 End Class
