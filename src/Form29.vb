@@ -24,9 +24,8 @@ Partial Public Class Form29
         End If
 
 
-        ' Style 4 is MsgBoxStyle.YesNo. Only a No answer stops the transfer, so closing the box
-        ' any other way continues.
-        If MsgBox("          Listede Gorulen ve Eski Veritabaninizdan Alinan Ogrenciler Ile Ogretmenler, Yeni Versiyonunuza Kaydedilecektir." & vbCr & vbCr & "DIKKAT : Eski Versiyonunuzdaki Bilgiler Alinmadan Once (Varsa) Yeni Versiyonunuza Kayitli Tum Bilgiler Silinecektir.!" & vbCr & vbCr & "          Devam Edip Aktarma Islemini Tamamlamak Istiyor Musunuz?", 4, "Onay Alma") = MsgBoxResult.No Then Exit Sub
+        ' Only a No answer stops the transfer, so closing the box any other way continues.
+        If MsgBox("          Listede Gorulen ve Eski Veritabaninizdan Alinan Ogrenciler Ile Ogretmenler, Yeni Versiyonunuza Kaydedilecektir." & vbCr & vbCr & "DIKKAT : Eski Versiyonunuzdaki Bilgiler Alinmadan Once (Varsa) Yeni Versiyonunuza Kayitli Tum Bilgiler Silinecektir.!" & vbCr & vbCr & "          Devam Edip Aktarma Islemini Tamamlamak Istiyor Musunuz?", MsgBoxStyle.YesNo, "Onay Alma") = MsgBoxResult.No Then Exit Sub
 
 
         ExcelBekle.Visible = True
