@@ -16,14 +16,13 @@ Public Class Form19
             Exit Sub
         End If
 
-        Dim sayi_2 As Integer?
+        Dim sayi As Integer?
         Dim oturum_id_no As String
         Dim yerlesen, yerlesemeyen As Integer
 
-        Dim sayi As Integer = 0
-        sayi_2 = Kayit_oturumlarTableAdapter.Oturum_Adi_Say(Trim(TextBox1.Text))
+        sayi = Kayit_oturumlarTableAdapter.Oturum_Adi_Say(Trim(TextBox1.Text))
         ' If the count comes back as Nothing, this comparison is not True, so the save goes ahead.
-        If sayi_2 > sayi Then
+        If sayi > 0 Then
             MsgBox("          " & TextBox1.Text & " Adiyla Sisteme Daha Once Bir Oturum Kaydedilmis. Lutfen Oturumunuza Baska Bir Ad Veriniz.", , "Oturum Daha Once Kaydedilmis")
             Exit Sub
         End If
@@ -87,31 +86,31 @@ Public Class Form19
         flds(18) = rs!blok_10
         flds(19) = rs!en_buyuk_blok
 
-        Dim sa, sb, sc, sd, se, sf, sg, sh, si, sj As Integer
-        Dim liste, toplam_liste As Integer
-        Dim sac, sign As Integer
+        Dim blok_1, blok_2, blok_3, blok_4, blok_5, blok_6, blok_7, blok_8, blok_9, blok_10 As Integer
+        Dim blok_adeti, oturma As Integer
+        Dim kapasite, en_buyuk_blok As Integer
         For satir = 0 To Form16.DataGridView4.Rows.Count - 1
             ' Only halls ticked in the first column are saved.
             If Form16.DataGridView4.Rows.Item(satir).Cells(0).Value = True Then
                 System.Windows.Forms.Application.DoEvents()
 
                 ' Val turns empty or non-numeric cells into 0 instead of failing.
-                sac = Val(Form16.DataGridView4.Rows.Item(satir).Cells(3).Value)
-                liste = Val(Form16.DataGridView4.Rows.Item(satir).Cells(4).Value)
-                toplam_liste = Val(Form16.DataGridView4.Rows.Item(satir).Cells(5).Value)
+                kapasite = Val(Form16.DataGridView4.Rows.Item(satir).Cells(3).Value)
+                blok_adeti = Val(Form16.DataGridView4.Rows.Item(satir).Cells(4).Value)
+                oturma = Val(Form16.DataGridView4.Rows.Item(satir).Cells(5).Value)
 
-                sa = Val(Form16.DataGridView4.Rows.Item(satir).Cells(6).Value)
-                sb = Val(Form16.DataGridView4.Rows.Item(satir).Cells(7).Value)
-                sc = Val(Form16.DataGridView4.Rows.Item(satir).Cells(8).Value)
-                sd = Val(Form16.DataGridView4.Rows.Item(satir).Cells(9).Value)
-                se = Val(Form16.DataGridView4.Rows.Item(satir).Cells(10).Value)
-                sf = Val(Form16.DataGridView4.Rows.Item(satir).Cells(11).Value)
-                sg = Val(Form16.DataGridView4.Rows.Item(satir).Cells(12).Value)
-                sh = Val(Form16.DataGridView4.Rows.Item(satir).Cells(13).Value)
-                si = Val(Form16.DataGridView4.Rows.Item(satir).Cells(14).Value)
-                sj = Val(Form16.DataGridView4.Rows.Item(satir).Cells(15).Value)
+                blok_1 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(6).Value)
+                blok_2 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(7).Value)
+                blok_3 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(8).Value)
+                blok_4 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(9).Value)
+                blok_5 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(10).Value)
+                blok_6 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(11).Value)
+                blok_7 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(12).Value)
+                blok_8 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(13).Value)
+                blok_9 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(14).Value)
+                blok_10 = Val(Form16.DataGridView4.Rows.Item(satir).Cells(15).Value)
                 ' Column 19 is stored as en_buyuk_blok.
-                sign = Val(Form16.DataGridView4.Rows.Item(satir).Cells(19).Value)
+                en_buyuk_blok = Val(Form16.DataGridView4.Rows.Item(satir).Cells(19).Value)
 
                 Try
 
@@ -122,21 +121,21 @@ Public Class Form19
                     flds(2).Value = Trim(Form16.DataGridView4.Rows.Item(satir).Cells(2).Value)
                     flds(3).Value = Trim(Form16.DataGridView4.Rows.Item(satir).Cells(16).Value)
                     flds(4).Value = Trim(Form16.DataGridView4.Rows.Item(satir).Cells(17).Value)
-                    flds(5).Value = sac
-                    flds(6).Value = liste
-                    flds(7).Value = toplam_liste
+                    flds(5).Value = kapasite
+                    flds(6).Value = blok_adeti
+                    flds(7).Value = oturma
                     flds(8).Value = Trim(Form16.DataGridView4.Rows.Item(satir).Cells(18).Value)
-                    flds(9).Value = sa
-                    flds(10).Value = sb
-                    flds(11).Value = sc
-                    flds(12).Value = sd
-                    flds(13).Value = se
-                    flds(14).Value = sf
-                    flds(15).Value = sg
-                    flds(16).Value = sh
-                    flds(17).Value = si
-                    flds(18).Value = sj
-                    flds(19).Value = sign
+                    flds(9).Value = blok_1
+                    flds(10).Value = blok_2
+                    flds(11).Value = blok_3
+                    flds(12).Value = blok_4
+                    flds(13).Value = blok_5
+                    flds(14).Value = blok_6
+                    flds(15).Value = blok_7
+                    flds(16).Value = blok_8
+                    flds(17).Value = blok_9
+                    flds(18).Value = blok_10
+                    flds(19).Value = en_buyuk_blok
 
                     rs.Update()
 
