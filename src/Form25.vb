@@ -87,8 +87,8 @@ Public Class Form25
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim s, h, i As Integer
-        Dim index As Object
-        Dim KitapcikIndex As Object
+        Dim CalismaKitabi As Object
+        Dim ExcelUygulamasi As Object
         Dim sinifsayisi As Integer = Val(Label4.Text)
         Dim okul, mudur As String
         Dim k2, k As Integer
@@ -106,19 +106,19 @@ Public Class Form25
         ExcelBekle.Visible = True
         ' Forces the wait label to paint before the long COM work blocks the UI thread.
         ExcelBekle.Refresh()
-        KitapcikIndex = CreateObject("Excel.Application")
-        index = KitapcikIndex.Workbooks.Add
-        Dim sheets As Object = index.Worksheets(1)
+        ExcelUygulamasi = CreateObject("Excel.Application")
+        CalismaKitabi = ExcelUygulamasi.Workbooks.Add
+        Dim sheets As Object = CalismaKitabi.Worksheets(1)
         sheets.PageSetup.TopMargin = 5
         sheets.PageSetup.BottomMargin = 5
-        KitapcikIndex.Columns("A").columnwidth = 4
-        KitapcikIndex.Columns("B").columnwidth = 7
-        KitapcikIndex.Columns("C").columnwidth = 24
-        KitapcikIndex.Columns("D").columnwidth = 14
-        KitapcikIndex.Columns("E").columnwidth = 10
-        KitapcikIndex.Columns("F").columnwidth = 5
-        KitapcikIndex.Columns("G").columnwidth = 10
-        KitapcikIndex.Columns("H").columnwidth = 7
+        ExcelUygulamasi.Columns("A").columnwidth = 4
+        ExcelUygulamasi.Columns("B").columnwidth = 7
+        ExcelUygulamasi.Columns("C").columnwidth = 24
+        ExcelUygulamasi.Columns("D").columnwidth = 14
+        ExcelUygulamasi.Columns("E").columnwidth = 10
+        ExcelUygulamasi.Columns("F").columnwidth = 5
+        ExcelUygulamasi.Columns("G").columnwidth = 10
+        ExcelUygulamasi.Columns("H").columnwidth = 7
         ' Loads only the salons of the chosen session, so Bina_Kat_Bul can match only rooms of
         ' this session.
         Me.Kayit_salonlarTableAdapter.Bul(VeritabaniDataSet.kayit_salonlar, oturum_kodu)
@@ -129,36 +129,36 @@ Public Class Form25
                 ' the bound grid.
                 Me.Kayit_ogrencilerTableAdapter.Sinifa_Gore(VeritabaniDataSet.kayit_ogrenciler, oturum_kodu, sinif)
                 If Kayit_ogrencilerDataGridView.Rows.Count > 0 Then
-                    KitapcikIndex.Range(KitapcikIndex.Cells(i, 1), KitapcikIndex.Cells(i, 8)).Select()
-                    KitapcikIndex.Selection.Merge()
-                    With KitapcikIndex.Selection
+                    ExcelUygulamasi.Range(ExcelUygulamasi.Cells(i, 1), ExcelUygulamasi.Cells(i, 8)).Select()
+                    ExcelUygulamasi.Selection.Merge()
+                    With ExcelUygulamasi.Selection
                         .horizontalAlignment = 3
                     End With
-                    KitapcikIndex.Cells(i, 1).Value = UCase(okul)
+                    ExcelUygulamasi.Cells(i, 1).Value = UCase(okul)
                     i += 1
-                    KitapcikIndex.Range(KitapcikIndex.Cells(i, 1), KitapcikIndex.Cells(i, 8)).Select()
-                    KitapcikIndex.Selection.Merge()
-                    With KitapcikIndex.Selection
+                    ExcelUygulamasi.Range(ExcelUygulamasi.Cells(i, 1), ExcelUygulamasi.Cells(i, 8)).Select()
+                    ExcelUygulamasi.Selection.Merge()
+                    With ExcelUygulamasi.Selection
                         .horizontalAlignment = 3
                     End With
-                    KitapcikIndex.Cells(i, 1).Value = Label19.Text & " EGITIM OGRETIM YILI " & Label18.Text & ". DONEM " & Label17.Text & ". YAZILI (" & Label15.Text & " Saat: " & Label16.Text & ")"
+                    ExcelUygulamasi.Cells(i, 1).Value = Label19.Text & " EGITIM OGRETIM YILI " & Label18.Text & ". DONEM " & Label17.Text & ". YAZILI (" & Label15.Text & " Saat: " & Label16.Text & ")"
                     i += 1
-                    KitapcikIndex.Range(KitapcikIndex.Cells(i, 1), KitapcikIndex.Cells(i, 8)).Select()
-                    KitapcikIndex.Selection.Merge()
-                    With KitapcikIndex.Selection
+                    ExcelUygulamasi.Range(ExcelUygulamasi.Cells(i, 1), ExcelUygulamasi.Cells(i, 8)).Select()
+                    ExcelUygulamasi.Selection.Merge()
+                    With ExcelUygulamasi.Selection
                         .horizontalAlignment = 3
                     End With
-                    KitapcikIndex.Cells(i, 1).Value = sinif & " SINIFININ SINAV YERİ ÇİZELGESİ"
+                    ExcelUygulamasi.Cells(i, 1).Value = sinif & " SINIFININ SINAV YERİ ÇİZELGESİ"
                     i += 1
-                    KitapcikIndex.Cells(i, 1).Value = "SN"
-                    KitapcikIndex.Cells(i, 2).Value = "NO"
-                    KitapcikIndex.Cells(i, 3).Value = "ADI SOYADI"
-                    KitapcikIndex.Cells(i, 4).Value = "SINAV"
-                    KitapcikIndex.Cells(i, 5).Value = "BİNA"
-                    KitapcikIndex.Cells(i, 6).Value = "KAT"
-                    KitapcikIndex.Cells(i, 7).Value = "SALON"
-                    KitapcikIndex.Cells(i, 8).Value = "SIRA"
-                    KitapcikIndex.Range(KitapcikIndex.Cells(i, 1), KitapcikIndex.Cells(i, 8)).Font.Bold = True
+                    ExcelUygulamasi.Cells(i, 1).Value = "SN"
+                    ExcelUygulamasi.Cells(i, 2).Value = "NO"
+                    ExcelUygulamasi.Cells(i, 3).Value = "ADI SOYADI"
+                    ExcelUygulamasi.Cells(i, 4).Value = "SINAV"
+                    ExcelUygulamasi.Cells(i, 5).Value = "BİNA"
+                    ExcelUygulamasi.Cells(i, 6).Value = "KAT"
+                    ExcelUygulamasi.Cells(i, 7).Value = "SALON"
+                    ExcelUygulamasi.Cells(i, 8).Value = "SIRA"
+                    ExcelUygulamasi.Range(ExcelUygulamasi.Cells(i, 1), ExcelUygulamasi.Cells(i, 8)).Font.Bold = True
                     ' k keeps the header row, so the borders cover the header plus all student
                     ' rows.
                     k = i
@@ -170,44 +170,44 @@ Public Class Form25
                         If Bina_Kat_Bul(Trim(Kayit_ogrencilerDataGridView.Rows(h).Cells(6).Value)) = True Then
                             ' SN is the student's position within this class, independent of the
                             ' sheet row i.
-                            KitapcikIndex.Cells(i, 1).Value = h + 1
-                            KitapcikIndex.Cells(i, 2).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(2).Value
-                            KitapcikIndex.Cells(i, 3).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(3).Value
-                            KitapcikIndex.Cells(i, 4).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(1).Value
-                            KitapcikIndex.Cells(i, 5).Value = bina
-                            KitapcikIndex.Cells(i, 6).Value = kat
-                            KitapcikIndex.Cells(i, 7).Value = salon
+                            ExcelUygulamasi.Cells(i, 1).Value = h + 1
+                            ExcelUygulamasi.Cells(i, 2).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(2).Value
+                            ExcelUygulamasi.Cells(i, 3).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(3).Value
+                            ExcelUygulamasi.Cells(i, 4).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(1).Value
+                            ExcelUygulamasi.Cells(i, 5).Value = bina
+                            ExcelUygulamasi.Cells(i, 6).Value = kat
+                            ExcelUygulamasi.Cells(i, 7).Value = salon
                             k2 = Kayit_ogrencilerDataGridView.Rows(h).Cells(7).Value
                             ' A seat value of -10 is printed as the text "Ö.M" instead of a
                             ' number.
                             If k2 = -10 Then
-                                KitapcikIndex.Cells(i, 8).Value = "Ö.M"
+                                ExcelUygulamasi.Cells(i, 8).Value = "Ö.M"
                             Else
-                                KitapcikIndex.Cells(i, 8).Value = k2
+                                ExcelUygulamasi.Cells(i, 8).Value = k2
                             End If
                         Else
-                            KitapcikIndex.Cells(i, 1).Value = h + 1
-                            KitapcikIndex.Cells(i, 2).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(2).Value
-                            KitapcikIndex.Cells(i, 3).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(3).Value
-                            KitapcikIndex.Cells(i, 4).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(1).Value
-                            KitapcikIndex.Cells(i, 5).Value = "---"
-                            KitapcikIndex.Cells(i, 6).Value = "---"
-                            KitapcikIndex.Cells(i, 7).Value = "---"
+                            ExcelUygulamasi.Cells(i, 1).Value = h + 1
+                            ExcelUygulamasi.Cells(i, 2).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(2).Value
+                            ExcelUygulamasi.Cells(i, 3).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(3).Value
+                            ExcelUygulamasi.Cells(i, 4).Value = Kayit_ogrencilerDataGridView.Rows(h).Cells(1).Value
+                            ExcelUygulamasi.Cells(i, 5).Value = "---"
+                            ExcelUygulamasi.Cells(i, 6).Value = "---"
+                            ExcelUygulamasi.Cells(i, 7).Value = "---"
                             k2 = Kayit_ogrencilerDataGridView.Rows(h).Cells(7).Value
                             If k2 = -10 Then
-                                KitapcikIndex.Cells(i, 8).Value = "Ö.M"
+                                ExcelUygulamasi.Cells(i, 8).Value = "Ö.M"
                             Else
-                                KitapcikIndex.Cells(i, 8).Value = k2
+                                ExcelUygulamasi.Cells(i, 8).Value = k2
                             End If
                         End If
                         i = i + 1
                     Next
-                    KitapcikIndex.Range(KitapcikIndex.Cells(k, 1), KitapcikIndex.Cells(i - 1, 8)).Borders.Color = 0L
-                    KitapcikIndex.Range(KitapcikIndex.Cells(k + 1, 1), KitapcikIndex.Cells(i - 1, 8)).horizontalAlignment = 1
+                    ExcelUygulamasi.Range(ExcelUygulamasi.Cells(k, 1), ExcelUygulamasi.Cells(i - 1, 8)).Borders.Color = 0L
+                    ExcelUygulamasi.Range(ExcelUygulamasi.Cells(k + 1, 1), ExcelUygulamasi.Cells(i - 1, 8)).horizontalAlignment = 1
                     i += 2
-                    KitapcikIndex.Cells(i, 7).Value = "Okul Müdürü"
+                    ExcelUygulamasi.Cells(i, 7).Value = "Okul Müdürü"
                     i += 1
-                    KitapcikIndex.Cells(i, 7).Value = mudur
+                    ExcelUygulamasi.Cells(i, 7).Value = mudur
                     i += 1
                     ' Inserts a manual page break above the row after the signature, so the next class
                     ' starts on a new printed page. Example: a first class of 20 students fills rows
@@ -224,11 +224,11 @@ Public Class Form25
             sheets.PageSetup.FitToPagesWide = 1
             sheets.PageSetup.FitToPagesTall = False
         End If
-        KitapcikIndex.Range(KitapcikIndex.Cells(1, 1), KitapcikIndex.Cells(1, 1)).Select()
+        ExcelUygulamasi.Range(ExcelUygulamasi.Cells(1, 1), ExcelUygulamasi.Cells(1, 1)).Select()
         ExcelBekle.Visible = False
-        KitapcikIndex.Range("A1:A1").Select()
+        ExcelUygulamasi.Range("A1:A1").Select()
         ' The workbook is shown to the user unsaved. The sheet is never written to disk here.
-        KitapcikIndex.Visible = True
+        ExcelUygulamasi.Visible = True
         GC.Collect()
 
     End Sub
