@@ -13,10 +13,10 @@ Public Class Form33
         ExcelBekle.Visible = False
     End Sub
     Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
-        Dim CevapXX As MsgBoxResult
+        Dim Cevap As MsgBoxResult
         If Sinav_kayitDataGridView.Rows.Count = 0 Then Exit Sub
-        CevapXX = MsgBox("          " & Sinav_adiTextBox.Text & " Adli Sinav Bilgilerini Sistemden Kalici Olarak Silmek Istediginizden Emin Misiniz?", MsgBoxStyle.YesNo, "ONAY ALMA")
-        If CevapXX = MsgBoxResult.No Then Exit Sub
+        Cevap = MsgBox("          " & Sinav_adiTextBox.Text & " Adli Sinav Bilgilerini Sistemden Kalici Olarak Silmek Istediginizden Emin Misiniz?", MsgBoxStyle.YesNo, "ONAY ALMA")
+        If Cevap = MsgBoxResult.No Then Exit Sub
 
         ' Refresh paints the wait label now, because the work below blocks the UI thread.
         ExcelBekle.Visible = True
@@ -39,8 +39,8 @@ Public Class Form33
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim Depo_RS As DAO.Field()
-        Dim sinav_bilgilerii, tumunundan, gereksiz, i, kontrol As Integer
-        Dim adi_soyadi, mybaglantividao As String
+        Dim sinav_bilgilerii, tumunundan, sayi, i, kapasite As Integer
+        Dim salon_adi, mybaglantividao As String
 
         If Sinav_kayitDataGridView.Rows.Count = 0 Then Exit Sub
         ExcelBekle.Visible = True
@@ -123,8 +123,8 @@ Public Class Form33
         Form16.DataGridView2.Rows.Clear()
         If Sinav_kayit_dgv2DataGridView.Rows.Count > 0 Then
             For tumunundan = 0 To Sinav_kayit_dgv2DataGridView.Rows.Count - 1
-                gereksiz = Sinav_kayit_dgv2DataGridView.Rows(tumunundan).Cells(2).Value
-                Form16.DataGridView2.Rows.Add(Sinav_kayit_dgv2DataGridView.Rows(tumunundan).Cells(1).Value, gereksiz)
+                sayi = Sinav_kayit_dgv2DataGridView.Rows(tumunundan).Cells(2).Value
+                Form16.DataGridView2.Rows.Add(Sinav_kayit_dgv2DataGridView.Rows(tumunundan).Cells(1).Value, sayi)
             Next
         End If
 
@@ -135,10 +135,10 @@ Public Class Form33
         If Sinav_kayit_dgv3DataGridView.Rows.Count > 0 Then
             For tumunundan = 0 To Sinav_kayit_dgv3DataGridView.Rows.Count - 1
                 ' Assigning the cell to an Integer throws on an empty cell.
-                gereksiz = Sinav_kayit_dgv3DataGridView.Rows(tumunundan).Cells(2).Value
+                sayi = Sinav_kayit_dgv3DataGridView.Rows(tumunundan).Cells(2).Value
                 ' The total of column 2 goes to Label9, for example 30 + 28 = 58.
-                sinav_bilgilerii = sinav_bilgilerii + gereksiz
-                Form16.DataGridView3.Rows.Add(Sinav_kayit_dgv3DataGridView.Rows(tumunundan).Cells(1).Value, gereksiz, Sinav_kayit_dgv3DataGridView.Rows(tumunundan).Cells(3).Value)
+                sinav_bilgilerii = sinav_bilgilerii + sayi
+                Form16.DataGridView3.Rows.Add(Sinav_kayit_dgv3DataGridView.Rows(tumunundan).Cells(1).Value, sayi, Sinav_kayit_dgv3DataGridView.Rows(tumunundan).Cells(3).Value)
             Next
         End If
 
@@ -147,14 +147,14 @@ Public Class Form33
         Sinav_kayit_secili_salonlarTableAdapter.Bul(Me.VeritabaniDataSet.sinav_kayit_secili_salonlar, Me.Sinav_koduTextBox.Text)
         ' This runs before the marking loop, so the marks set below come after it.
         Form16.tumunu_kaldir()
-        gereksiz = 0
+        sayi = 0
         ' Halls are matched by trimmed name against column 2 of Form16.DataGridView4. Every
         ' matching row is ticked and counted.
         If Sinav_kayit_secili_salonlarDataGridView.Rows.Count > 0 And Form16.DataGridView4.Rows.Count > 0 Then
             For tumunundan = 0 To Sinav_kayit_secili_salonlarDataGridView.Rows.Count - 1
-                adi_soyadi = Trim(Sinav_kayit_secili_salonlarDataGridView.Rows(tumunundan).Cells(1).Value)
+                salon_adi = Trim(Sinav_kayit_secili_salonlarDataGridView.Rows(tumunundan).Cells(1).Value)
                 For i = 0 To Form16.DataGridView4.Rows.Count - 1
-                    If adi_soyadi = Trim(Form16.DataGridView4.Rows(i).Cells(2).Value) Then
+                    If salon_adi = Trim(Form16.DataGridView4.Rows(i).Cells(2).Value) Then
                         Form16.DataGridView4.Rows(i).Cells(0).Value = True
                         Form16.DataGridView4.Rows(i).Cells(0).Style.BackColor = SecAnaRenk
                         Form16.DataGridView4.Rows(i).Cells(2).Style.BackColor = SecAltRenk
@@ -162,18 +162,18 @@ Public Class Form33
                         ' Label10 sums column 3 of each matched hall, plus one per hall when
                         ' CheckBox1 is ticked. For example, halls of 20 and 24 give 46 when it is
                         ' ticked and 44 when it is not.
-                        kontrol = Form16.DataGridView4.Rows(i).Cells(3).Value
+                        kapasite = Form16.DataGridView4.Rows(i).Cells(3).Value
                         If Form16.CheckBox1.Checked = True Then
-                            gereksiz = gereksiz + kontrol + 1
+                            sayi = sayi + kapasite + 1
                         Else
-                            gereksiz = gereksiz + kontrol
+                            sayi = sayi + kapasite
                         End If
                     End If
                 Next
             Next
         End If
 
-        Form16.Label10.Text = gereksiz
+        Form16.Label10.Text = sayi
 
         Form16.DataGridView2.Sort(Form16.DataGridView2.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
 
