@@ -1,13 +1,13 @@
 Public Class Form13
-    Public ogrno As String
+    Public ogretmen_kodu As String
     ''' <summary>
-    ''' Clears the fields and ogrno, so Save and Delete refuse to run until a teacher is loaded
+    ''' Clears the fields and ogretmen_kodu, so Save and Delete refuse to run until a teacher is loaded
     ''' again.
     ''' </summary>
     Public Function temizle()
         TextBox1.Text = ""
         TextBox3.Text = ""
-        ogrno = ""
+        ogretmen_kodu = ""
         Temizle = 1
     End Function
 
@@ -23,16 +23,16 @@ Public Class Form13
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' With no rows, CurrentRow would be Nothing.
         If OgretmenlerDataGridView.Rows.Count = 0 Then Exit Sub
-        ' The hidden first column holds ogretmen_kodu. A non-empty ogrno is what lets Save and
+        ' The hidden first column holds ogretmen_kodu. A non-empty ogretmen_kodu is what lets Save and
         ' Delete run.
-        ogrno = Trim(OgretmenlerDataGridView.CurrentRow.Cells(0).Value)
+        ogretmen_kodu = Trim(OgretmenlerDataGridView.CurrentRow.Cells(0).Value)
         TextBox1.Text = Trim(OgretmenlerDataGridView.CurrentRow.Cells(1).Value)
         TextBox3.Text = Trim(OgretmenlerDataGridView.CurrentRow.Cells(2).Value)
 
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        If ogrno = "" Then
+        If ogretmen_kodu = "" Then
             MsgBox("         Hicbir Ogretmen Secmemissiniz.", MsgBoxStyle.OkOnly, "Ogretmen Secilmemis")
             Exit Sub
         End If
@@ -47,9 +47,9 @@ Public Class Form13
         If MsgBox("          Sectiginiz Ogretmenin Bilgileri Duzenlediginiz Sekliyle Guncellenecektir. Devam Edip Guncelleme Islemini Gerceklestirmek Istediginizden Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = MsgBoxResult.No Then
             Exit Sub
         End If
-        ' The row is updated in place under ogrno, so the teacher keeps its code, and a write that
+        ' The row is updated in place under ogretmen_kodu, so the teacher keeps its code, and a write that
         ' fails leaves the stored row as it was.
-        OgretmenlerTableAdapter.Ogretmen_Guncelle(Trim(TextBox1.Text), TextBox3.Text, ogrno)
+        OgretmenlerTableAdapter.Ogretmen_Guncelle(Trim(TextBox1.Text), TextBox3.Text, ogretmen_kodu)
         Me.OgretmenlerTableAdapter.Fill(Me.VeritabaniDataSet.ogretmenler)
         OgretmenlerDataGridView.Sort(OgretmenlerDataGridView.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
         Call temizle()
@@ -57,14 +57,14 @@ Public Class Form13
     End Sub
 
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        If ogrno = "" Then
+        If ogretmen_kodu = "" Then
             MsgBox("         Hicbir Ogretmen Secmemissiniz.", MsgBoxStyle.OkOnly, "Ogretmen Secilmemis")
             Exit Sub
         End If
         If MsgBox("          Sectiginiz Ogretmenin Bilgileri Sistemden Kalici Olarak Silinecektir. Devam Edip Silme Islemini Gerceklestirmek Istediginizden Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = MsgBoxResult.No Then
             Exit Sub
         End If
-        OgretmenlerTableAdapter.Ogretmen_Sil(ogrno)
+        OgretmenlerTableAdapter.Ogretmen_Sil(ogretmen_kodu)
         Me.OgretmenlerTableAdapter.Fill(Me.VeritabaniDataSet.ogretmenler)
         OgretmenlerDataGridView.Sort(OgretmenlerDataGridView.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
         Call temizle()
