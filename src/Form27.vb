@@ -121,11 +121,11 @@ Public Class Form27
 
     Function Tamponlari_Temizle()
 
-        For Each falf In My.Computer.FileSystem.GetFiles(Kaynak_Yolu & "blttampon")
-            My.Computer.FileSystem.DeleteFile(falf)
+        For Each dosya In My.Computer.FileSystem.GetFiles(Kaynak_Yolu & "blttampon")
+            My.Computer.FileSystem.DeleteFile(dosya)
         Next
-        For Each falf In My.Computer.FileSystem.GetFiles(Kaynak_Yolu & "blttampon2")
-            My.Computer.FileSystem.DeleteFile(falf)
+        For Each dosya In My.Computer.FileSystem.GetFiles(Kaynak_Yolu & "blttampon2")
+            My.Computer.FileSystem.DeleteFile(dosya)
         Next
         Return 1
     End Function

@@ -199,13 +199,13 @@ Public Class Form28
                             dosya_1 = "____/__/__  |  __:__:__  |  " + dosya_1
                         End If
 
-                        Dim not1 As String = ""
+                        Dim surum_yedek As String = ""
                         If dosya_1.Contains("Š") Then
                             Dim geciciler() As String = Split(dosya_1, "Š", -1, CompareMethod.Binary)
                             dosya_1 = geciciler(0)
-                            not1 = geciciler(1)
+                            surum_yedek = geciciler(1)
                         End If
-                        DataGridView1.Rows.Add(dosya_1, diziler2(i), not1)
+                        DataGridView1.Rows.Add(dosya_1, diziler2(i), surum_yedek)
 
                     End If
                 Next
@@ -245,13 +245,13 @@ Public Class Form28
                 End Try
                 ZipFile.ExtractToDirectory(Kaynak_Yolu & "blttampon\dvc.zip", Kaynak_Yolu & "blttampon2")
 
-                Dim dizi22 As String
-                Dim dosya33 As String
-                For Each dosya33 In My.Computer.FileSystem.GetFiles( _
+                Dim yedek_veritabani As String
+                Dim dosya As String
+                For Each dosya In My.Computer.FileSystem.GetFiles( _
      Kaynak_Yolu & "blttampon2")
-                    dizi22 = dosya33
+                    yedek_veritabani = dosya
                 Next
-                My.Computer.FileSystem.CopyFile(dizi22, (Kaynak_Yolu & "veritabani.MDB"), True)
+                My.Computer.FileSystem.CopyFile(yedek_veritabani, (Kaynak_Yolu & "veritabani.MDB"), True)
                 Tamponlari_Temizle()
                 MsgBox("          " & Isim_Yedek & " Adli Yedeginiz Buluttan Basariyla Yuklendi.!")
                 Me.Dispose()
