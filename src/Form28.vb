@@ -230,7 +230,7 @@ Public Class Form28
             Dim Yol_Yedek As String = DataGridView1.CurrentRow.Cells(1).Value
             Dim Isim_Yedek As String = DataGridView1.CurrentRow.Cells(0).Value
             If Surum_Yedek = Surum Then
-                If MsgBox("          Su Anki Veritabaninizdaki Bilgilerin Yerine " & Isim_Yedek & " Adli Yedeginizdeki Bilgiler Yuklenecektir. Su Anki Veritabaninizda Bulunan Bilgilere Ihtiyac Duymaniz Halinde Ulasabilmeniz Icin Yedegini Almaniz Onerilir." + Chr(13) + Chr(13) + "          Devam Edip " + Isim_Yedek + " Adli Yedegi Buluttan Yuklemek Istediginize Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = vbNo Then
+                If MsgBox("          Su Anki Veritabaninizdaki Bilgilerin Yerine " & Isim_Yedek & " Adli Yedeginizdeki Bilgiler Yuklenecektir. Su Anki Veritabaninizda Bulunan Bilgilere Ihtiyac Duymaniz Halinde Ulasabilmeniz Icin Yedegini Almaniz Onerilir." + vbCr + vbCr + "          Devam Edip " + Isim_Yedek + " Adli Yedegi Buluttan Yuklemek Istediginize Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = vbNo Then
                     Exit Sub
                 End If
 
@@ -271,7 +271,7 @@ Public Class Form28
         End If
         Dim Yol_Yedek As String = DataGridView1.CurrentRow.Cells(1).Value
         Dim Isim_Yedek As String = DataGridView1.CurrentRow.Cells(0).Value
-        If MsgBox(Isim_Yedek & " Adli Yedeginiz Buluttan KALICI OLARAK Silinecektir." + Chr(13) + Chr(13) + "          Devam Edip " + Isim_Yedek + " Adli Yedegi Buluttan Silmek Istediginize Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = vbNo Then
+        If MsgBox(Isim_Yedek & " Adli Yedeginiz Buluttan KALICI OLARAK Silinecektir." + vbCr + vbCr + "          Devam Edip " + Isim_Yedek + " Adli Yedegi Buluttan Silmek Istediginize Emin Misiniz?", MsgBoxStyle.YesNo, "Onay Alma") = vbNo Then
             Exit Sub
         End If
 
