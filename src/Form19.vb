@@ -139,7 +139,7 @@ Public Class Form19
 
                     rs.Update()
 
-                Catch I As Exception
+                Catch ex As Exception
                     'HATA OLURSA ONUNLA ILGILEN
 
                     Kayit_salonlarTableAdapter.Sil(oturum_id_no)
